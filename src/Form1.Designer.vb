@@ -132,7 +132,6 @@ Partial Class Form1
         Me.PictureBox8.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox8.TabIndex = 12
         Me.PictureBox8.TabStop = False
-        Me.PictureBox8.Visible = False
         '
         'PictureBox7
         '
@@ -142,7 +141,6 @@ Partial Class Form1
         Me.PictureBox7.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox7.TabIndex = 11
         Me.PictureBox7.TabStop = False
-        Me.PictureBox7.Visible = False
         '
         'PictureBox6
         '
@@ -152,7 +150,6 @@ Partial Class Form1
         Me.PictureBox6.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox6.TabIndex = 10
         Me.PictureBox6.TabStop = False
-        Me.PictureBox6.Visible = False
         '
         'PictureBox5
         '
@@ -162,7 +159,6 @@ Partial Class Form1
         Me.PictureBox5.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox5.TabIndex = 9
         Me.PictureBox5.TabStop = False
-        Me.PictureBox5.Visible = False
         '
         'PictureBox4
         '
@@ -172,7 +168,6 @@ Partial Class Form1
         Me.PictureBox4.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox4.TabIndex = 8
         Me.PictureBox4.TabStop = False
-        Me.PictureBox4.Visible = False
         '
         'PictureBox3
         '
@@ -182,7 +177,6 @@ Partial Class Form1
         Me.PictureBox3.Size = New System.Drawing.Size(2, 47)
         Me.PictureBox3.TabIndex = 7
         Me.PictureBox3.TabStop = False
-        Me.PictureBox3.Visible = False
         '
         'AxWindowsMediaPlayer1
         '

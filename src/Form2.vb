@@ -1,0 +1,10 @@
+Public Class Form2
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.BackColor = My.Settings.color
+    End Sub
+
+    Private Sub Form2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        BeginInvoke(New MethodInvoker(AddressOf Form1.BringToFront))
+    End Sub
+End Class
