@@ -1,0 +1,87 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What every test of the dock shares: the settings at their defaults, a folder of its own, the
+' dock started as the program starts it, and the modal windows that the code opens answered in
+' order, as a user would answer them.
+Public MustInherit Class DockTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+    Private ReadOnly Steps As New Queue(Of Action(Of Form))
+    Private Answering As Timer
+
+    Sub New()
+        Directory.CreateDirectory(Folder)
+        Settings.Reset()
+    End Sub
+
+    Protected Function StartDock() As Form1
+        Dim dock = MyProject.Forms.Form1
+        dock.Show()
+        Pump()
+        Return dock
+    End Function
+
+    ' Lets the dock's timers run for a moment.
+    Protected Shared Sub Pump()
+        For i = 1 To 20
+            Threading.Thread.Sleep(10)
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' One step a tick, on the modal window on top; a window that no step expects is closed, so that
+    ' no test hangs.
+    Protected Sub Answer(ParamArray windowSteps() As Action(Of Form))
+        For Each windowStep In windowSteps
+            Steps.Enqueue(windowStep)
+        Next
+        If Answering IsNot Nothing Then Return
+        Answering = New Timer With {.Interval = 200}
+        AddHandler Answering.Tick, Sub()
+                                       Dim window = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                       If window Is Nothing Then Return
+                                       window.BeginInvoke(If(Steps.Count > 0, Steps.Dequeue(), Sub(f As Form) f.Close()), window)
+                                   End Sub
+        Answering.Start()
+    End Sub
+
+    Protected Shared Function Click(text As String) As Action(Of Form)
+        Return Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = text).PerformClick()
+    End Function
+
+    ' Types the path into a file dialog and accepts it.
+    Protected Shared Function Choose(path As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   f.AcceptButton.PerformClick()
+               End Sub
+    End Function
+
+    ' Raises a control's event as Windows Forms does for a click or a press of the mouse.
+    Protected Shared Sub Raise(control As Control, handler As String, e As EventArgs)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ' A program of the test's own: it adds a line to the file "ran" each time that it starts.
+    Protected Function Program() As String
+        Dim script = Path.Combine(Folder, "program.sh")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo started >> " & Path.Combine(Folder, "ran") & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Return script
+    End Function
+
+    Protected Function Runs() As Integer
+        Threading.Thread.Sleep(2000)
+        Return If(File.Exists(Path.Combine(Folder, "ran")), File.ReadAllLines(Path.Combine(Folder, "ran")).Length, 0)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Answering IsNot Nothing Then Answering.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Close()
+            f.Dispose()
+        Next
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
