@@ -36,11 +36,7 @@ Public Class DockJobsTests
     Sub Move_TheDockAndItsBackgroundFollowTheMouse()
         Dim dock = StartDock()
         Dim start = dock.Location
-        Cursor.Position = dock.PointToScreen(New Point(100, 5))
-        Raise(dock.PictureBox1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 100, 5, 0))
-        Cursor.Position = Cursor.Position + New Size(40, 30)
-        Pump()
-        Raise(dock.PictureBox1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 140, 35, 0))
+        Xdotool("mousemove " & Centre(dock.PictureBox1) & " mousedown 1 sleep 0.3 mousemove_relative 40 30 sleep 0.3 mouseup 1")
         Assert.Equal(start + New Size(40, 30), dock.Location)
         Assert.Equal(New Point(dock.Left, dock.Top + 19), MyProject.Forms.Form2.Location)
     End Sub

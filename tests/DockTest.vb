@@ -58,10 +58,21 @@ Public MustInherit Class DockTest
                End Sub
     End Function
 
-    ' Raises a control's event as Windows Forms does for a click or a press of the mouse.
-    Protected Shared Sub Raise(control As Control, handler As String, e As EventArgs)
-        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    ' Runs xdotool on the display while the dock goes on taking its events: only the window on top
+    ' takes a click, as for a user.
+    Protected Shared Sub Xdotool(arguments As String)
+        Using run = Process.Start("xdotool", arguments)
+            Do Until run.HasExited
+                Pump()
+            Loop
+        End Using
+        Pump()
     End Sub
+
+    Protected Shared Function Centre(control As Control) As String
+        Dim spot = control.PointToScreen(New Point(control.Width \ 2, control.Height \ 2))
+        Return spot.X & " " & spot.Y
+    End Function
 
     ' A program of the test's own: it adds a line to the file "ran" each time that it starts.
     Protected Function Program() As String

@@ -33,7 +33,7 @@ Public Class SettingsMenuTests
         Assert.Equal(chosen, Settings.pic3)
         Dim dock = StartDock()
         Assert.NotNull(dock.Pic3.Image)
-        Raise(dock.Pic3, "OnClick", EventArgs.Empty)
+        Xdotool("mousemove " & Centre(dock.Pic3) & " click 1")
         Assert.Equal(1, Runs())
     End Sub
 
@@ -41,8 +41,7 @@ Public Class SettingsMenuTests
     Sub Launch_StartsPic6sProgramOnceAndAnEmptySlotDoesNothing()
         Settings.pic6 = Program()
         Dim dock = StartDock()
-        Raise(dock.Pic1, "OnClick", EventArgs.Empty)
-        Raise(dock.Pic6, "OnClick", EventArgs.Empty)
+        Xdotool("mousemove " & Centre(dock.Pic1) & " click 1 sleep 1 mousemove " & Centre(dock.Pic6) & " click 1")
         Assert.Equal(1, Runs())
     End Sub
 
