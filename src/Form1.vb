@@ -159,6 +159,8 @@ Public Class Form1
                     Form8.Close()
                 End If
             Catch
+                My.Settings.Reload()
+                MsgBox("Import Settings Failed.")
             End Try
         End If
     End Sub
@@ -344,7 +346,7 @@ Public Class Form1
 
     Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportToolStripMenuItem.Click
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             TextBox1.Text = OpenFileDialog1.FileName
             R = New StreamReader(TextBox1.Text)
             ListBox1.Items.Clear()
@@ -399,12 +401,14 @@ Public Class Form1
                 MsgBox("Import Settings Canceled.")
             End If
         Catch
+            My.Settings.Reload()
+            MsgBox("Import Settings Failed.")
         End Try
     End Sub
 
     Private Sub ExportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToolStripMenuItem.Click
         Try
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             TextBox2.Text = SaveFileDialog1.FileName
             ListBox1.Items.Clear()

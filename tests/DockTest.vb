@@ -12,10 +12,18 @@ Public MustInherit Class DockTest
 
     Sub New()
         Directory.CreateDirectory(Folder)
+        ' Mono resets and saves only the settings that are loaded; reading one loads them all.
+        Dim loaded = Settings.name
         Settings.Reset()
     End Sub
 
     Protected Function StartDock() As Form1
+        ' The test host's own arguments reach Form1_Load as a file to import, which can't be read: each
+        ' start reports it and reloads the saved settings, so the test's settings are saved first.
+        Settings.Save()
+        Dim queued = Steps.ToArray()
+        Steps.Clear()
+        Answer({Click("OK")}.Concat(queued).ToArray())
         Dim dock = MyProject.Forms.Form1
         dock.Show()
         Pump()
