@@ -49,10 +49,10 @@ Partial Class Form1
         Me.AboutProgramToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.AboutProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutProgramToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SetNameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ThemeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ManageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MusicToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -299,21 +299,21 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutProgramToolStripMenuItem, Me.AboutProgramToolStripMenuItem1, Me.ManageToolStripMenuItem, Me.ToolStripMenuItem2, Me.MusicToolStripMenuItem1, Me.ExitToolStripMenuItem, Me.ResetAllToolStripMenuItem, Me.ShowGridLinesToolStripMenuItem, Me.AllSettingsToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetNameToolStripMenuItem, Me.ThemeToolStripMenuItem, Me.ManageToolStripMenuItem, Me.AboutProgramToolStripMenuItem, Me.MusicToolStripMenuItem1, Me.ExitToolStripMenuItem, Me.ResetAllToolStripMenuItem, Me.ShowGridLinesToolStripMenuItem, Me.AllSettingsToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(186, 202)
         '
-        'AboutProgramToolStripMenuItem
+        'SetNameToolStripMenuItem
         '
-        Me.AboutProgramToolStripMenuItem.Name = "AboutProgramToolStripMenuItem"
-        Me.AboutProgramToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.AboutProgramToolStripMenuItem.Text = "Set Name"
+        Me.SetNameToolStripMenuItem.Name = "SetNameToolStripMenuItem"
+        Me.SetNameToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.SetNameToolStripMenuItem.Text = "Set Name"
         '
-        'AboutProgramToolStripMenuItem1
+        'ThemeToolStripMenuItem
         '
-        Me.AboutProgramToolStripMenuItem1.Name = "AboutProgramToolStripMenuItem1"
-        Me.AboutProgramToolStripMenuItem1.Size = New System.Drawing.Size(185, 22)
-        Me.AboutProgramToolStripMenuItem1.Text = "Theme"
+        Me.ThemeToolStripMenuItem.Name = "ThemeToolStripMenuItem"
+        Me.ThemeToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.ThemeToolStripMenuItem.Text = "Theme"
         '
         'ManageToolStripMenuItem
         '
@@ -321,11 +321,11 @@ Partial Class Form1
         Me.ManageToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
         Me.ManageToolStripMenuItem.Text = "Manage programs"
         '
-        'ToolStripMenuItem2
+        'AboutProgramToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(185, 22)
-        Me.ToolStripMenuItem2.Text = "About Program"
+        Me.AboutProgramToolStripMenuItem.Name = "AboutProgramToolStripMenuItem"
+        Me.AboutProgramToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.AboutProgramToolStripMenuItem.Text = "About Program"
         '
         'MusicToolStripMenuItem1
         '
@@ -505,10 +505,10 @@ Partial Class Form1
     Friend WithEvents yourname As System.Windows.Forms.Label
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents AboutProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutProgramToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ManageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MusicToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ShowDockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -6,7 +6,7 @@ Public Class SettingsMenuTests
     <Fact>
     Sub SetName_IsShownOnTheDockAtTheNextStart()
         Answer(Sub(box) box.Controls("TextBox1").Text = "Zoe", Click("Save"), Click("OK"))
-        StartDock().AboutProgramToolStripMenuItem.PerformClick()
+        StartDock().SetNameToolStripMenuItem.PerformClick()
         MyProject.Forms.Form1.Close()
         Settings.Reload()
         Assert.StartsWith("Zoe", StartDock().yourname.Text)
@@ -16,7 +16,7 @@ Public Class SettingsMenuTests
     <Fact>
     Sub Theme_SavesTheChosenColourAndTheBackgroundTakesIt()
         Answer(Sub(box) DirectCast(box.Controls("ComboBox1"), ComboBox).SelectedItem = "Purple", Click("OK"))
-        StartDock().AboutProgramToolStripMenuItem1.PerformClick()
+        StartDock().ThemeToolStripMenuItem.PerformClick()
         Settings.Reload()
         Assert.Equal(Color.Purple, Settings.color)
         Assert.Equal(Color.Purple, MyProject.Forms.Form2.BackColor)
@@ -59,7 +59,7 @@ Public Class SettingsMenuTests
     <Fact>
     Sub About_OpensFromTheSettingsMenuAndTheTrayMenu()
         Dim dock = StartDock()
-        For Each item In {dock.ToolStripMenuItem2, dock.AboutProgramToolStripMenuItem2}
+        For Each item In {dock.AboutProgramToolStripMenuItem, dock.AboutProgramToolStripMenuItem2}
             Dim shown As Form = Nothing
             Answer(Sub(box) shown = box, Click("OK"))
             item.PerformClick()
