@@ -12,6 +12,6 @@ Public Class Form2
     End Sub
 
     Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
-        CType(sender, Form1).BringToFront()
+        Form1.BringToFront()
     End Sub
 End Class
